@@ -47,6 +47,7 @@ Public Class MainForm
         Dim Yosou As String
         Dim Calcul As Integer
         Dim display(8) As String
+        display(8) = ""   '最後の行が Nothing だと Mono の TextBox.Lines が例外を出すため、空行にする
         Dim newday As Date = todayDate
 
         '日付が１２月３１日又は１月1日,２日の場合、連休明けの1月４日を表示。何故かと言うと取れるからである。
