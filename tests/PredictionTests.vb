@@ -1,6 +1,3 @@
-Imports NUMBERS4HITTER
-Imports Xunit
-
 ''' <summary>
 ''' スタートとリセットのテスト。日付は faketime で決める (README のテストコマンド)。
 ''' </summary>

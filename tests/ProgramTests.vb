@@ -1,6 +1,3 @@
-Imports NUMBERS4HITTER
-Imports Xunit
-
 ''' <summary>
 ''' 起動、ヘルプ > バージョン(&amp;A)、ファイル > 終了(&amp;X) のテスト。
 ''' </summary>
