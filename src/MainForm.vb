@@ -207,6 +207,10 @@ Public Class MainForm
 
                         End Select
                 End Select
+                ' When Jan 4 falls on a weekend, newday has moved on to the Monday, and so does the heading.
+                If display(0) = "＜１月４日ナンバーズ４予想＞" And newday.Day <> 4 Then
+                    display(0) = "＜月曜日のナンバーズ４予想＞"
+                End If
 
 
             End With

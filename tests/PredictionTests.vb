@@ -56,6 +56,11 @@ Public Class PredictionTests
             Click(newYearsEve, "startbtn")
             Assert.False(Find(newYearsEve, "startbtn").Enabled)
         End Using
+        Using janFourthOnSunday As MainForm = ShowForm("2014-12-31")
+            Click(janFourthOnSunday, "startbtn")
+            Assert.Equal("1 2 4 1", Digits(janFourthOnSunday))
+            Assert.Equal("＜月曜日のナンバーズ４予想＞", Lines(janFourthOnSunday)(0))
+        End Using
     End Sub
 
     <Fact>
