@@ -355,6 +355,7 @@ Public Class MainForm
 
         Dim verForm As New VersionForm
         verForm.ShowDialog() '別フォームとして呼ぶ
+        verForm.Dispose()
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
 
         Exit Sub 'このSubルーチンを抜ける

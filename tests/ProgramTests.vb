@@ -41,6 +41,7 @@ Public Class ProgramTests
             Assert.True(modal)
             Assert.Contains(GetType(MainForm).Assembly.GetName().Version.ToString(), versionText)
             Assert.Empty(Application.OpenForms.OfType(Of VersionForm)())
+            Assert.True(shown.IsDisposed)
         End Using
     End Sub
 
