@@ -143,7 +143,7 @@ Public Class MainForm
             keta4.Text = Mid(Yosou, 1, 1)
 
             '配列格納
-            waku(i) = CStr(keta1.Text + keta2.Text + keta3.Text + keta4.Text) '数字を文字に連結する。
+            waku(i) = keta1.Text + keta2.Text + keta3.Text + keta4.Text '数字を文字に連結する。
 
             '曜日ごとに表示を変える。
 
